@@ -1,4 +1,4 @@
-' 按 NOTES 中的各项工作，经 My.Forms 的默认实例驱动 Form1 与 zhuce
+' 经 My.Forms 的默认实例驱动 Form1 与 zhuce
 Public Class ZhuceTests
     Private Const Shellas As String = "HKEY_CURRENT_USER\ComputerTestKey\Shellas"
 
